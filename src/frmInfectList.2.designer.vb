@@ -1,0 +1,56 @@
+Partial Class frmInfectList
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents pnlTop As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmdProliferation As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Line1 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents pnlBottom As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents pnlMiddle As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents sTab As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents sTabA As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sTabB As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents cmdInfectInfo As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdList As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSRList As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdIRList As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSeek As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents dtpEymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents dtpSymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents pBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents pnlsTabBback As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmdSendList As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSend As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents optSpecimen06 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSpecimen05 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSpecimen04 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSpecimen03 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSpecimen02 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSpecimen01 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents btnTokenApply As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Line2 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents btnNotice As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Line3 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents pnlNewSpr As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlNewTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnSeek As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents dtiNeymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents dtiNsymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents sTabNew As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents sprNewList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprNewList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents chkOld As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnTokenReg As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Line4 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents CMS As System.Windows.Forms.ContextMenuStrip
+End Class
