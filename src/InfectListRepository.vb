@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
-Imports pelnodexCalculateStructure
+Imports cspCalculateStructure
 Imports ConvenientLib.Common.Sqls
-Imports pelnodexModCommon.modCommon
+Imports cspModCommon.modCommon
 
 Public Class InfectListRepository
     Public Shared Function GetErrors() As List(Of clsCalculateStructure.infectListRecord)

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon.modCommon
+Imports cspModCommon.modCommon
 Imports garmeTro.modInfectManagement
 Imports System.IO
 Imports Newtonsoft.Json.Linq
@@ -251,7 +251,7 @@ Public Class clsAutoInfectListReport
         ' sent as "1", and any other value is sent as "0". For example, "a,0" gives crltnYn=1 and
         ' "a,1" gives crltnYn=0.
         Dim Num() As String = Split(WSREC.YoungsuPrtProg, ",")
-        If Num.Count > 0 Then
+        If Num.Count > 1 Then
             YoungsuPrtProg = Num(1)
             If YoungsuPrtProg = "0" Then YoungsuPrtProg = "1" Else YoungsuPrtProg = "0"
         Else
@@ -387,7 +387,7 @@ Public Class clsAutoInfectListReport
         ' the body.
         Dim YoungsuPrtProg As String
         Dim Num() As String = Split(WSREC.YoungsuPrtProg, ",")
-        If Num.Count > 0 Then
+        If Num.Count > 1 Then
             YoungsuPrtProg = Num(1)
             If YoungsuPrtProg = "0" Then YoungsuPrtProg = "1" Else YoungsuPrtProg = "0"
         Else

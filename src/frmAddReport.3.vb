@@ -213,6 +213,17 @@ Partial Public Class frmAddReport
         End If
     End Sub
 
+    Private Sub btnAddressSearch_Click(sender As Object, e As EventArgs) Handles btnAddressSearch.Click
+        Dim f = New frmAddressSearch
+        f.ShowDialog()
+        ' Without a pick the boxes stay as they were; a pick fills both and clears their marks.
+        If f.Zip = "" Then Exit Sub
+        txtPost.Text = f.Zip
+        txtAddress.Text = f.Juso
+        txtPost.BackColor = Color.White
+        txtAddress.BackColor = Color.White
+    End Sub
+
     Private Sub chkFrgnY_CheckedChanged(sender As Object, e As EventArgs) Handles chkFrgnY.CheckedChanged
         ' The search button follows only the "Y" box. Unchecking it disables the button but leaves
         ' any nation code already entered.

@@ -5,10 +5,10 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
-Imports pelnodexModCommon
-Imports pelnodexModComSpread
-Imports pelnodexModCommon.CsText
-Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports cspModCommon
+Imports cspModComSpread
+Imports cspModCommon.CsText
+Imports cspCalculateStructure.clsCalculateStructure
 
 Partial Public Class frmInfectList
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -82,7 +82,7 @@ Partial Public Class frmInfectList
         Dim JrDir2 As String = JrDir & ilR.Saup
         ' The jr tables are monthly. The name is "jr" plus the first six characters of Ymd, so an
         ' Ymd of yyyyMMdd gives jryyyyMM.
-        Dim JrTable As String = $"jr{Left(ilR.Ymd, 6)}"
+        Dim JrTable As String = $"jr{Strings.Left(ilR.Ymd, 6)}"
         ' A month with no jr table gives "" instead of a query error.
         If TableExists(JrDir2, JrTable) = False Then Exit Function
         Dim arg As String

@@ -20,7 +20,7 @@ Partial Public Class frmInfectList
 
     Friend WithEvents 삭제ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Public tUsrR As pelnodexVarSetup.clsVarSetup.userRecord
+    Public tUsrR As cspVarSetup.clsVarSetup.userRecord
 
     ''' <summary>
     ''' This form instance is created with each list form, before the constructor body runs, even if

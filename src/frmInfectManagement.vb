@@ -516,7 +516,7 @@ Public Class frmInfectManagement
                 End Select
                 responseUpdate = True
             Case Else
-                errMsg = errorMessageSeek(infectType, errMsg)
+                errMsg = errorMessageSeek(infectType, echoNo)
                 Call Msg("에러가 발생하였습니다.!!" & vbNewLine & vbNewLine & "에러코드 : " & errMsg, MessageBoxButtons.OK, 1, "")
                 responseUpdate = False
         End Select

@@ -1,6 +1,6 @@
-Imports pelnodexCalculateStructure.clsVar
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComSpread.modComSpread
+Imports cspCalculateStructure.clsVar
+Imports cspModCommon.modCommon
+Imports cspModComSpread.modComSpread
 
 Public Class frmPtgSearch
     Private ReadOnly Property sv1 As FarPoint.Win.Spread.SheetView

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Public Class frmTokenReg
     Public Saup As Integer

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Module modInfectManagement
 #Region "Infectious Diseases Management 관련 자료구조"
