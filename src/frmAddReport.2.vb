@@ -380,7 +380,7 @@ Partial Public Class frmAddReport
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
 
         Cancel = True
-        Dispose()
+        Close()
 
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class frmAddReport
         ' Marks a successful send so that FormClosing does not flag the dialog as cancelled.
         SendTrue = True
 
-        Dispose()
+        Close()
 
     End Sub
 

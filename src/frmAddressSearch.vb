@@ -19,7 +19,7 @@ Public Class frmAddressSearch
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ' The typed text is matched anywhere in the address or the zip code.
@@ -38,6 +38,6 @@ Public Class frmAddressSearch
     Private Sub sprAddress_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprAddress.CellDoubleClick
         Zip = CellX(sprAddress.Sheets(0), e.Row, "우편번호").Value
         Juso = CellX(sprAddress.Sheets(0), e.Row, "주소").Value
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

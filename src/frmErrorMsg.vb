@@ -13,7 +13,7 @@ Public Class frmErrorMsg
     Public ApplyToken As Boolean
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub frmErrorMsg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -46,6 +46,6 @@ Public Class frmErrorMsg
 
     Private Sub btnReInput_Click(sender As Object, e As EventArgs) Handles btnReInput.Click
         Me.ReInput = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class frmNationChoice
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub frmNationChoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -59,6 +59,6 @@ Public Class frmNationChoice
         ' Codes gets the code without the "54" prefix. It stays Nothing if the form is closed with
         ' the exit button.
         Codes = CellX(sprNation.Sheets(0), e.Row, "국가코드").Value
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

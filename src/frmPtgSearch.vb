@@ -265,7 +265,7 @@ Public Class frmPtgSearch
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         CancelBool = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnSend_Click(sender As Object, e As EventArgs) Handles btnSend.Click
@@ -301,7 +301,7 @@ Public Class frmPtgSearch
             Exit Sub
         End If
 
-        ' The caller reads these after the form is disposed. They are plain string fields, so they
+        ' The caller reads these after the form is closed. They are plain string fields, so they
         ' keep their values. They are set only here, after every check has passed.
         PtcCode = txtPtgCode.Text
         ExmCode = txtExmCode.Text
@@ -310,7 +310,7 @@ Public Class frmPtgSearch
         spcEtc = txtSpcEtc.Text
 
         SendTrue = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>

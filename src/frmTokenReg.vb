@@ -58,13 +58,13 @@ Public Class frmTokenReg
         clsSaupSetup.Update(Saup, "061", InfectTokenPW)
 
         Msg("등록이 완료되었습니다. 환경설정을 Reset 한 후 신고하세요!!", MessageBoxButtons.OK, 1, "")
-        Me.Dispose()
+        Me.Close()
 
 
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

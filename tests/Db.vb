@@ -34,8 +34,16 @@ Public Module Db
         Return CDbl(Value("SELECT il_auto FROM infectlist WHERE il_chart = @p0", chart))
     End Function
 
+    Private ReadOnly random As New Random
+
+    ' An identity number of its own, so the agency stand-in sees no earlier report of the patient.
+    Public Function NewJumin() As String
+        Return "8001011" & random.Next(100000, 999999)
+    End Function
+
     ' A patient with a phone and an identity number, kept encrypted as the program keeps them.
-    Public Sub AddPatient(chart As String, Optional jumin As String = "8001011234567", Optional wekuk As String = "0")
+    Public Sub AddPatient(chart As String, Optional jumin As String = Nothing, Optional wekuk As String = "0")
+        jumin = If(jumin, NewJumin())
         Exec("REPLACE INTO wj (wj_chart, wj_suname, wj_hptel, wj_post, wj_juso, wj_sex, wj_birthday, wj_wekuk, wj_jumin, wj_etc22)
               VALUES (@p0, '홍길동', '01012345678', '04524', '서울특별시 중구 세종대로 110', 'M', '19800101', @p2, AES_ENCRYPT(@p1, @p3), NULL)",
              chart, jumin, wekuk, EncKey)

@@ -139,6 +139,7 @@ Public Class RegisterTests
         Dim frm = ShowList()
         frm.chkOld.Checked = True
         Assert.True(frm.sTabA.Visible)
+        frm.sTab.SelectedTabIndex = 1
         frm.cmdSeek.PerformClick()
         Dim sh = frm.sprList.Sheets(0)
         Dim r = Enumerable.Range(0, sh.RowCount).First(Function(i) sh.Cells(i, 1).Value & "" = "T-OLD")

@@ -32,7 +32,7 @@ Public Class ReportTests
     End Function
 
     <Fact> Public Sub OccurrenceReportIsFiledAndTheRowShowsDone()
-        AddPatient("T-OCC", "8001011000001")
+        AddPatient("T-OCC")
         Dim auto = AddEntry("T-OCC")
         Dim frm = RegisterTests.ShowList()
         Dim name As String = ""
@@ -54,8 +54,9 @@ Public Class ReportTests
     End Sub
 
     <Fact> Public Sub RejectedReportListsTheServersMessagesAndReopensTheForm()
-        AddPatient("T-DUP1", "8001011000002")
-        AddPatient("T-DUP2", "8001011000002")
+        Dim jumin = NewJumin()
+        AddPatient("T-DUP1", jumin)
+        AddPatient("T-DUP2", jumin)
         AddEntry("T-DUP1")
         Dim auto = AddEntry("T-DUP2")
         Dim frm = RegisterTests.ShowList()
@@ -67,7 +68,7 @@ Public Class ReportTests
         Ui.Script(Click("btnSend"),
                   Sub(f)
                       Dim sh = DirectCast(f, frmErrorMsg).sprList.Sheets(0)
-                      errors.AddRange(Enumerable.Range(0, sh.RowCount).Select(Function(i) sh.Cells(i, 0).Value & ""))
+                      errors.AddRange(Enumerable.Range(0, sh.RowCount).Select(Function(i) CStr(sh.Cells(i, 0).Value)))
                       Click("btnReInput")(f)
                   End Sub,
                   Sub(f)
@@ -84,7 +85,7 @@ Public Class ReportTests
     Private Shared Function OccurrenceForm() As frmAddReport
         Return New frmAddReport With {.Gubun = "0", .OCC = New InfectModel.Occurrence With {
             .ptntNm = "홍길동", .idntUnknwnYn = "N", .ptntTelno = "010-1234-5678", .ptntFrgnrYn = "N", .ptntRrnoYn = "Y",
-            .ptntRrno = "8001011000003", .ptntDthCd = "10", .icdCd = "NA0003", .ptntClsfCd = "01", .dgnsYmd = Now.ToString("yyyyMMdd"),
+            .ptntRrno = NewJumin(), .ptntDthCd = "10", .icdCd = "NA0003", .ptntClsfCd = "01", .dgnsYmd = Now.ToString("yyyyMMdd"),
             .dbtSmptmCd = "01", .dgnsInspExctnCd = "01"}}
     End Function
 
@@ -141,7 +142,7 @@ Public Class ReportTests
     End Sub
 
     <Fact> Public Sub PathogenReportIsFiledWithCodesFromTheSearch()
-        AddPatient("T-PTG", "8001011000004")
+        AddPatient("T-PTG")
         Dim auto = AddEntry("T-PTG")
         Dim frm = RegisterTests.ShowList()
         Dim pick = Sub(search As frmPtgSearch, grid As FpSpread, handler As String, code As String)
@@ -258,7 +259,7 @@ Public Class ReportTests
 
     Private Shared Function Occurrence(death As String) As InfectModel.Occurrence
         Return New InfectModel.Occurrence With {.ptntNm = "김환자", .ptntTelno = "010-1111-2222", .idntUnknwnYn = "N", .ptntFrgnrYn = "N",
-            .ptntRrnoYn = "Y", .ptntRrno = "70010110000" & death, .ptntDthCd = death, .csdth1Cn = "폐렴", .dthYmd = Now.ToString("yyyyMMdd"),
+            .ptntRrnoYn = "Y", .ptntRrno = NewJumin(), .ptntDthCd = death, .csdth1Cn = "폐렴", .dthYmd = Now.ToString("yyyyMMdd"),
             .icdCd = "NA0012", .ptntClsfCd = "01", .dgnsYmd = Now.ToString("yyyyMMdd"), .onstYmd = Now.ToString("yyyyMMdd"),
             .dbtSmptmCd = "01", .dgnsInspExctnCd = "01", .invrYn = "N", .dclrInstId = "12345678", .dclrInstDgnsDrNm = "김의사"}
     End Function

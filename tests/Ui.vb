@@ -7,6 +7,7 @@ Public Module Ui
     Private ReadOnly handled As New HashSet(Of Form)
     Private ReadOnly againSteps As New HashSet(Of Action(Of Form))
     Private WithEvents timer As Timer
+    Private busy As Boolean
 
     Public Sub Script(ParamArray acts() As Action(Of Form))
         steps = New Queue(Of Action(Of Form))(acts)
@@ -24,13 +25,33 @@ Public Module Ui
 
     Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
         handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
-        If steps.Count = 0 Then Return
+        If busy Then Return
+        If steps.Count = 0 Then
+            ' A window no step waits for is closed, so that the test fails instead of hanging.
+            Dim stray = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not handled.Contains(f))
+            If stray IsNot Nothing Then
+                handled.Add(stray)
+                stray.BeginInvoke(Answer(DialogResult.Cancel), stray)
+            End If
+            Return
+        End If
         Dim again = againSteps.Contains(steps.Peek())
-        Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso (again OrElse Not handled.Contains(f)))
+        Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso (again OrElse Not handled.Contains(f)))
         If top Is Nothing Then Return
         handled.Add(top)
         ' Run after this tick, so that a window the step opens gets its own turn.
-        top.BeginInvoke(steps.Dequeue(), top)
+        Dim act = steps.Dequeue()
+        busy = True
+        top.BeginInvoke(Sub()
+                            busy = False
+                            Try
+                                act(top)
+                            Catch ex As Exception
+                                Messages.Add("step failed: " & ex.ToString())
+                                steps.Clear()
+                                handled.Clear()
+                            End Try
+                        End Sub)
     End Sub
 
     ' A step for the window already acted on (after the message box it opened has closed).
@@ -53,7 +74,7 @@ Public Module Ui
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
-        Assert.True(Done, "a window the test waited for did not open")
+        Assert.True(Done, "a window the test waited for did not open; seen: " & String.Join(" | ", Messages))
     End Sub
 
     ' Closes a message box with that answer, keeping its text.
