@@ -322,9 +322,14 @@ Namespace DevExpress.XtraEditors
         Inherits Control
         Implements ISupportInitialize
 
+        ' Only the line itself takes room, in the middle of the bounds given, so the fields it runs past stay visible.
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y + height \ 2, width, 1, specified)
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            e.Graphics.DrawLine(Pens.LightGray, 0, Height \ 2, Width, Height \ 2)
+            e.Graphics.DrawLine(Pens.LightGray, 0, 0, Width, 0)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
