@@ -5,17 +5,7 @@ Imports FarPoint.Win.Spread
 
 ' The register window: opening, searching, deleting, the token, the old tab, sorting and closing.
 Public Class RegisterTests
-    Implements IDisposable
-
-    Public Sub New()
-        Db.Open()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-    End Sub
+    Inherits WindowTests
 
     Public Shared Function ShowList(Optional part As String = "9") As frmInfectList
         Dim frm As New frmInfectList

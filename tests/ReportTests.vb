@@ -6,17 +6,10 @@ Imports FarPoint.Win.Spread
 
 ' The reports, notices and the token application, against the agency stand-in that tests/run.sh starts.
 Public Class ReportTests
-    Implements IDisposable
+    Inherits WindowTests
 
     Public Sub New()
-        Db.Open()
         SetToken("TEST-TOKEN", "TEST-KEY")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
     End Sub
 
     ' Clicks the row's button in the new list, as the grid does.

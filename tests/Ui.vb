@@ -107,8 +107,19 @@ Public Module Ui
     Public Function Invoke(target As Object, name As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
     End Function
-
-    Public Function Field(target As Object, name As String) As Object
-        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(target)
-    End Function
 End Module
+
+' A test of the program's windows: the database as the start opens it, and no window left open after.
+Public MustInherit Class WindowTests
+    Implements IDisposable
+
+    Protected Sub New()
+        Db.Open()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
