@@ -42,11 +42,12 @@ Public Class RegisterTests
         AddEntry("T-SEEK1", "20261110", check1:="1")
         AddEntry("T-SEEK2", "20261111")
         AddEntry("T-NOJR", "20261010")
-        Exec("CREATE TABLE IF NOT EXISTS garmetro_jr1.jr202611 (jr_saup VARCHAR(2), jr_chart VARCHAR(20), jr_weibgu CHAR(1),
+        Dim jr = WSREC.JinryoDir & "1"
+        Exec($"CREATE TABLE IF NOT EXISTS {jr}.jr202611 (jr_saup VARCHAR(2), jr_chart VARCHAR(20), jr_weibgu CHAR(1),
               jr_yuhyung VARCHAR(10), jr_jinchal VARCHAR(10), jr_ymd CHAR(8), jr_dc CHAR(1), jr_etc1 VARCHAR(10))")
-        Exec("DELETE FROM garmetro_jr1.jr202611 WHERE jr_chart = 'T-SEEK1'")
-        Exec("INSERT INTO garmetro_jr1.jr202611 VALUES ('1', 'T-SEEK1', '1', '1', '01', '20261110', '0', '1')")
-        Exec("DROP TABLE IF EXISTS garmetro_jr1.jr202610")
+        Exec($"DELETE FROM {jr}.jr202611 WHERE jr_chart = 'T-SEEK1'")
+        Exec($"INSERT INTO {jr}.jr202611 VALUES ('1', 'T-SEEK1', '1', '1', '01', '20261110', '0', '1')")
+        Exec($"DROP TABLE IF EXISTS {jr}.jr202610")
         Dim frm = ShowList()
         frm.dtiNsymd.Value = #10/1/2026#
         frm.dtiNeymd.Value = #11/10/2026#
