@@ -288,6 +288,15 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As Utils.AppearanceObject
         Public ReadOnly Property ImageOptions As New ImageOptions
+
+        ' A Windows Forms button keeps room for its border and padding, which clips the caption away at the
+        ' designers' 18-pixel height; the control draws its caption across its whole face, as this does.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim pressed As Boolean = Capture AndAlso Control.MouseButtons = Windows.Forms.MouseButtons.Left
+            ControlPaint.DrawButton(e.Graphics, ClientRectangle, If(Not Enabled, ButtonState.Inactive, If(pressed, ButtonState.Pushed, ButtonState.Normal)))
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        End Sub
     End Class
 
     Public Class PanelControl
