@@ -34,11 +34,11 @@ Public Class frmInfectNotice
 
     Private Sub sprNotice_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprNotice.CellClick
         If e.ColumnHeader Then Exit Sub
-        Dim id As New MySqlParameter("@id", CellX(sprNotice.Sheets(0), e.Row, "번호").Value & "")
-        Dim dt = My_SELECT(myCon, " SELECT in_msg FROM infectnotice WHERE in_id = @id ", WSREC.DBDir, id)
+        Dim id As String = CellX(sprNotice.Sheets(0), e.Row, "번호").Value & ""
+        Dim dt = My_SELECT(myCon, " SELECT in_msg FROM infectnotice WHERE in_id = @id ", WSREC.DBDir, New MySqlParameter("@id", id))
         If dt.Rows.Count = 0 Then Exit Sub
         txtMsg.Text = dt.Rows(0)("in_msg") & ""
-        My_EXECUTE(myCon, " UPDATE infectnotice SET in_readyn = 'Y' WHERE in_id = @id ", WSREC.DBDir, New MySqlParameter("@id", id.Value))
+        My_EXECUTE(myCon, " UPDATE infectnotice SET in_readyn = 'Y' WHERE in_id = @id ", WSREC.DBDir, New MySqlParameter("@id", id))
         CellX(sprNotice.Sheets(0), e.Row, "확인").Value = "읽음"
     End Sub
 End Class
