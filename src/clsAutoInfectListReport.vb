@@ -162,8 +162,8 @@ Public Class clsAutoInfectListReport
                 Dim ntcMttrCnS As String = jObj.SelectToken("ntcMttrCn")
                 ' In a VB string "\r\n" is four literal characters, not a line break, so this
                 ' turns escaped break markers in the notice text into real line breaks before the
-                ' text is stored.
-                ntcMttrCnS = ntcMttrCnS.Replace("\r\n", Environment.NewLine)
+                ' text is stored. A notice without content stays Nothing.
+                ntcMttrCnS = ntcMttrCnS?.Replace("\r\n", Environment.NewLine)
                 Dim ntcMttrTypeCd As JToken = jObj.SelectToken("ntcMttrTypeCd")
                 Dim regDt As JToken = jObj.SelectToken("regDt")
                 Dim regNm As JToken = jObj.SelectToken("regNm")
@@ -284,7 +284,7 @@ Public Class clsAutoInfectListReport
         parameters += String.Format("&rsdncIndstnctYn={0}", OCC.rsdncIndstnctYn)                                                        '거주시설여부
         parameters += String.Format("&ptntDthCd={0}", OCC.ptntDthCd)                                                                    '환자사망코드(10=생존,20=사망)
         parameters += String.Format("&icdCd={0}", OCC.icdCd)                                                                            '한국표준질병코드(KCD)코드
-        parameters += String.Format("&icdSmptmSignCn={0}", OCC.icdSmptmSignCn)                                                          'ICD증상발현여부
+        parameters += String.Format("&icdSmptmSignCn={0}", UrlEncode(OCC.icdSmptmSignCn, Encoding.UTF8))                                'ICD증상발현여부
         parameters += String.Format("&ptntClsfCd={0}", OCC.ptntClsfCd)                                                                  '환자분류코드
         parameters += String.Format("&dgnsYmd={0}", OCC.dgnsYmd)                                                                        '진단년월일
         parameters += String.Format("&dbtSmptmCd={0}", OCC.dbtSmptmCd)                                                                  '의심증상코드
@@ -292,11 +292,11 @@ Public Class clsAutoInfectListReport
         parameters += String.Format("&dgnsInspExctnCd={0}", OCC.dgnsInspExctnCd)                                                        '진단조사실시코드
         parameters += String.Format("&invrYn={0}", OCC.invrYn)                                                                          '역학조사여부(조사결과3그룹이상발생, 조사결과동일집단3명이상)
         parameters += String.Format("&dclrInstId={0}", OCC.dclrInstId)                                                                  '신고기관ID
-        parameters += String.Format("&dclrInstDgnsDrNm={0}", OCC.dclrInstDgnsDrNm)                                                      '신고기관진단의사명
+        parameters += String.Format("&dclrInstDgnsDrNm={0}", UrlEncode(OCC.dclrInstDgnsDrNm, Encoding.UTF8))                            '신고기관진단의사명
         ' Cause and date of death are sent only for ptntDthCd "20", so a survivor report carries
         ' neither field.
         If OCC.ptntDthCd = "20" Then
-            parameters += String.Format("&csdth1Cn={0}", OCC.csdth1Cn)                                                                  '사인
+            parameters += String.Format("&csdth1Cn={0}", UrlEncode(OCC.csdth1Cn, Encoding.UTF8))                                        '사인
             parameters += String.Format("&dthYmd={0}", OCC.dthYmd)                                                                      '사망년월일
         End If
 
@@ -306,9 +306,10 @@ Public Class clsAutoInfectListReport
 
         '요청 데이터 로그 기록
         Using writer As New StreamWriter(logFilePath, True)
-            ' Token and password are replaced with **** only in the logged copy. The request body
-            ' still carries the real values.
-            writer.WriteLine(String.Format("[{0}] - Request : {1}", DateTime.Now, ApplyURL + Replace(Replace(parameters, "&certKeyVl=" & WKSREC(Saup).kSetup31, "&certKeyVl=****"), "&certPswdVl=" & WKSREC(Saup).kSetup32, "&certPswdVl=****")))
+            ' Token, password and the patient's name, phone, identity or passport number and
+            ' address are replaced with **** only in the logged copy. The request body still
+            ' carries the real values.
+            writer.WriteLine(String.Format("[{0}] - Request : {1}", DateTime.Now, ApplyURL + RegularExpressions.Regex.Replace(parameters, "&(certKeyVl|certPswdVl|ptntNm|ptntTelno|ptntRrno|ptntPno|ptntRnAddr)=[^&]*", "&$1=****")))
         End Using
 
         '요청 및 응답 데이터 처리
@@ -412,23 +413,23 @@ Public Class clsAutoInfectListReport
         parameters += "&hsptlDevBizPicNm=melnono"                                                                                     '의료기관개발사업자명
         parameters += "&hsptlDevKndNm=New클릭"                                                                                          '의료기관개발명
         parameters += String.Format("&instfrfrId={0}", ptg.instfrfrId)                                                                  '기관ID
-        parameters += String.Format("&instfrfrPicNm={0}", ptg.instfrfrPicNm)                                                            '기관진단담당의사명
+        parameters += String.Format("&instfrfrPicNm={0}", UrlEncode(ptg.instfrfrPicNm, Encoding.UTF8))                                  '기관진단담당의사명
         parameters += String.Format("&ptntNm={0}", ptntNm_UTF8)                                                                         '환자성명
         parameters += String.Format("&ptntBrthYmd={0}", ptg.ptntBrthYmd)                                                                '환자생년월일(yyyy-mm-dd)
         parameters += String.Format("&ptntGndrCd={0}", ptg.ptntGndrCd)                                                                  '환자성별코드
         parameters += String.Format("&ptntRgstno={0}", ptg.ptntRgstno)                                                                  '환자등록번호(의료기관등록번호)
-        parameters += String.Format("&clncDeptNm={0}", ptg.clncDeptNm)                                                                  '임상진료부서명
+        parameters += String.Format("&clncDeptNm={0}", UrlEncode(ptg.clncDeptNm, Encoding.UTF8))                                        '임상진료부서명
         parameters += String.Format("&spcmnCdListNm={0}", ptg.spcmnCdListNm)                                                            '검체코드목록명
-        parameters += String.Format("&spcmnEtcNm={0}", ptg.spcmnEtcNm)                                                                  '검체기타명
+        parameters += String.Format("&spcmnEtcNm={0}", UrlEncode(ptg.spcmnEtcNm, Encoding.UTF8))                                        '검체기타명
         parameters += String.Format("&exmntnCdListNm={0}", ptg.exmntnCdListNm)                                                          '검사코드목록명
         parameters += String.Format("&dtlExmntnCdListNm={0}", ptg.dtlExmntnCdListNm)                                                    '세부검사코드목록명
-        parameters += String.Format("&exmntnEtcNm={0}", ptg.exmntnEtcNm)                                                                '검사기타명
+        parameters += String.Format("&exmntnEtcNm={0}", UrlEncode(ptg.exmntnEtcNm, Encoding.UTF8))                                      '검사기타명
         parameters += String.Format("&pthgnCd={0}", ptg.pthgnCd)                                                                        '병원체코드
         parameters += String.Format("&rqstYmd={0}", ptg.rqstYmd)                                                                        '의뢰년월일(yyyy-mm-dd)
         parameters += String.Format("&dgnsYmd={0}", ptg.dgnsTmd)                                                                        '진단년월일(yyyy-mm-dd)
-        parameters += String.Format("&rmrkCn={0}", ptg.rmrkCn)                                                                          '비고내용
+        parameters += String.Format("&rmrkCn={0}", UrlEncode(ptg.rmrkCn, Encoding.UTF8))                                                '비고내용
         parameters += String.Format("&inisCd={0}", ptg.inisCd)                                                                          '발생경로코드
-        parameters += String.Format("&inisPicNm={0}", ptg.inisPicNm)                                                                    '발생경로담당자명
+        parameters += String.Format("&inisPicNm={0}", UrlEncode(ptg.inisPicNm, Encoding.UTF8))                                          '발생경로담당자명
 
         '로그 파일 경로 및 파일명 설정
         Dim currentDate As String = DateTime.Now.ToString("yyyyMMdd")
@@ -436,7 +437,7 @@ Public Class clsAutoInfectListReport
 
         '요청 데이터 로그 기록
         Using writer As New StreamWriter(logFilePath, True)
-            writer.WriteLine(String.Format("[{0}] - Request : {1}", DateTime.Now, ApplyURL + Replace(Replace(parameters, "&certKeyVl=" & WKSREC(Saup).kSetup31, "&certKeyVl=****"), "&certPswdVl=" & WKSREC(Saup).kSetup32, "&certPswdVl=****")))
+            writer.WriteLine(String.Format("[{0}] - Request : {1}", DateTime.Now, ApplyURL + RegularExpressions.Regex.Replace(parameters, "&(certKeyVl|certPswdVl|ptntNm)=[^&]*", "&$1=****")))
         End Using
 
         '요청 및 응답 데이터 처리

@@ -72,6 +72,7 @@ Public Class clsInfectManagement
             kwaSpdLoad.tUsrR = tUsrR
             kwaSpdLoad.ShowDialog()
         End If
+        kwaSpdLoad.Dispose()
         kwaSpdLoad = Nothing
 
         ' Returns True even when no token is set or the dialog was not shown.

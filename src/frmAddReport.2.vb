@@ -233,8 +233,7 @@ Partial Public Class frmAddReport
 
             End Select
 
-            ' ParseExact throws if dgnsYmd is not an exact yyyyMMdd date. The same parsed value
-            ' also seeds the onset date below.
+            ' ParseExact throws if dgnsYmd or onstYmd is not an exact yyyyMMdd date.
             Dim dthYmd As DateTime = DateTime.ParseExact(Occ.dgnsYmd, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
 
             dtpJinYmd.Value = dthYmd
@@ -250,7 +249,7 @@ Partial Public Class frmAddReport
             End If
 
 
-            dtpBalYmd.Value = dthYmd
+            dtpBalYmd.Value = DateTime.ParseExact(Occ.onstYmd, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
 
             If Occ.dgnsInspExctnCd = "01" Then
 

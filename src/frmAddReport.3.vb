@@ -91,6 +91,7 @@ Partial Public Class frmAddReport
         Dim f = New frmPtgSearch
         f.pCode = PTG.infectCode
         f.ShowDialog()
+        f.Dispose()
         If f.CancelBool = False Then
             txtSpcmnCdListNm.Text = f.spcCode
             txtSpcmnEtcNm.Text = f.spcEtc
@@ -203,6 +204,7 @@ Partial Public Class frmAddReport
     Private Sub btnNationSearch_Click(sender As Object, e As EventArgs) Handles btnNationSearch.Click
         Dim f = New frmNationChoice
         f.ShowDialog()
+        f.Dispose()
         ' The box always takes f.Codes, so an empty result overwrites an earlier code and marks
         ' the box yellow.
         txtNationCode.Text = f.Codes
@@ -216,6 +218,7 @@ Partial Public Class frmAddReport
     Private Sub btnAddressSearch_Click(sender As Object, e As EventArgs) Handles btnAddressSearch.Click
         Dim f = New frmAddressSearch
         f.ShowDialog()
+        f.Dispose()
         ' Without a pick the boxes stay as they were; a pick fills both and clears their marks.
         If f.Zip = "" Then Exit Sub
         txtPost.Text = f.Zip

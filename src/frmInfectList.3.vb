@@ -90,9 +90,11 @@ Partial Public Class frmInfectList
             ' patients the seventh digit is "0", so only wekuk decides.
             If {"5", "6", "7", "8"}.Contains(sexCheck) Or m.wekuk = "1" Then
                 ptntRs.ptntFrgnrYn = "Y"
-                ' A non-empty etc22 clears the unknown flag, so the passport prompt appears only
-                ' when etc22 is empty and identity is unknown.
+                ' A non-empty etc22 is the passport number: it stands in for an unknown number and
+                ' clears the unknown flag, so the passport prompt appears only when etc22 is empty
+                ' and identity is unknown.
                 If m.etc22 <> "" Then
+                    If ptntRs.idntUnknwnYn = "Y" Then ptntRs.ptntPno = m.etc22
                     ptntRs.idntUnknwnYn = "N"
                 End If
                 If m.etc22 = "" And ptntRs.idntUnknwnYn = "Y" Then
@@ -239,6 +241,7 @@ Partial Public Class frmInfectList
             frm2.OccAuto = oilR.Auto
             frm2.Gubun = "0"
             frm2.ShowDialog()
+            frm2.Dispose()
             If frm2.Cancel = True Then Exit Sub
             ' The edited record replaces ptntRs, so a retry starts from the user's last input, not
             ' the defaults.
@@ -320,6 +323,7 @@ Partial Public Class frmInfectList
             frm2.PTG = ptgRs
             frm2.Gubun = "1"
             frm2.ShowDialog()
+            frm2.Dispose()
             If frm2.Cancel = True Then Exit Sub
             ptgRs = frm2.PTG
             frm2 = Nothing

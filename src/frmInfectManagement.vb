@@ -223,7 +223,7 @@ Public Class frmInfectManagement
             ir.hsptl_Swknd = "New클릭"      '병의원SW명
             ir.DPLCT_AT = "1"       '중복여부
             If Mid(WSREC.YoungsuPrtProg, 3, 1) = "1" Then
-                ir.DPLCT_AT = "1"
+                ir.DPLCT_AT = "0"
             End If
             ir.RSPNS_MSSAGE_TY = "0"    '정상응답메시지구분
             ir.FRGNR_AT = "N"        '외국인여부
@@ -245,7 +245,7 @@ Public Class frmInfectManagement
             & "&icd_cd=" & ir.icd_Cd _
             & "&atfss_de=" & ir.ATFSS_DE _
             & "&dgnss_de=" & ir.dgnss_De _
-            & "&sttemnt=" & ir.sttemnt_De _
+            & "&sttemnt_de=" & ir.sttemnt_De _
             & "&patnt_cl_cd=" & ir.PATNT_CL_CD _
             & "&mdlcnst_kcn_instt_id=" & ir.MDLCNST_KCN_INSTT_ID _
             & "&doctr_nm=" & ir.DOCTR_NM _

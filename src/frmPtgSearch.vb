@@ -67,7 +67,11 @@ Public Class frmPtgSearch
 
         Dim row As Integer
 
-        If dt.Rows.Count = 0 Then Exit Sub
+        If dt.Rows.Count = 0 Then
+            ' An empty pathogen search clears the old list, so nothing stale can be picked.
+            If Gubun = "01" Then sv1.RowCount = 0
+            Exit Sub
+        End If
 
         Select Case Gubun
             Case "01"
@@ -216,6 +220,7 @@ Public Class frmPtgSearch
                 txtExmEtc.Select()
             Else
                 txtExmEtc.Enabled = False
+                txtExmEtc.Text = ""
             End If
         End With
     End Sub
@@ -231,6 +236,7 @@ Public Class frmPtgSearch
                 txtSpcEtc.Select()
             Else
                 txtSpcEtc.Enabled = False
+                txtSpcEtc.Text = ""
             End If
         End With
     End Sub

@@ -191,7 +191,7 @@ Module modInfectManagement
     ''' Assigns 0 to Auto and "" to every text field except Dc, which is the one text field given
     ''' "0".
     ''' </summary>
-    Public Sub ilRecordClear(ByVal ilR As infectListRecord)
+    Public Sub ilRecordClear(ByRef ilR As infectListRecord)
         ilR.Auto = 0
         ilR.Saup = ""          ' 사업자번호
         ilR.Weibgu = ""        ' 의료재활기관명
@@ -234,7 +234,7 @@ Module modInfectManagement
 #End Region
 
 #Region "전염병 레코드를 Clear 한다."
-    Public Sub ioRecordClear(ByVal oioR As infectionOccurrenceRecord)
+    Public Sub ioRecordClear(ByRef oioR As infectionOccurrenceRecord)
         oioR.OGCR = ""
         oioR.patnt_Nm = ""
         oioR.PATNT_IHIDNUM = ""
@@ -287,7 +287,7 @@ Module modInfectManagement
 #End Region
 
 #Region "검체의뢰 레코드를 Clear 한다."
-    Public Sub isRecordClear(ByVal oisR As infectionSampleRecord)
+    Public Sub isRecordClear(ByRef oisR As infectionSampleRecord)
         oisR.OGCR = ""
         oisR.DPLCT_AT = ""
         oisR.RSPNS_MSSAGE_TY = ""
@@ -326,7 +326,7 @@ Module modInfectManagement
 #End Region
 
 #Region "병원체검사결과 레코드를 Clear 한다."
-    Public Sub irRecordClear(ByVal oirR As infectionResultRecord)
+    Public Sub irRecordClear(ByRef oirR As infectionResultRecord)
         oirR.OGCR = ""
         oirR.DPLCT_AT = ""
         oirR.RSPNS_MSSAGE_TY = ""
@@ -364,7 +364,7 @@ Module modInfectManagement
 #End Region
 
 #Region "검체전송 레코드를 Clear 한다."
-    Public Sub ispRecordClear(ByVal oispR As infectionSpecimenRecord)
+    Public Sub ispRecordClear(ByRef oispR As infectionSpecimenRecord)
         oispR.OGCR = ""
         oispR.DPLCT_AT = ""
         oispR.RSPNS_MSSAGE_TY = ""

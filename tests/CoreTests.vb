@@ -13,6 +13,7 @@ Public Class CoreTests
         Assert.Equal("T-READ", r.Chart)
         Assert.Equal("장티푸스", r.infectName)
         Assert.False(modInfectManagement.ilReadFromAuto(-1, r))
+        Assert.Equal("", r.Chart)
     End Sub
 
     <Fact> Public Sub xmlValueSeekTakesTheFirstTaggedValue()

@@ -42,11 +42,11 @@ Public Module Db
     End Function
 
     ' A patient with a phone and an identity number, kept encrypted as the program keeps them.
-    Public Sub AddPatient(chart As String, Optional jumin As String = Nothing, Optional wekuk As String = "0")
+    Public Sub AddPatient(chart As String, Optional jumin As String = Nothing, Optional wekuk As String = "0", Optional passport As String = Nothing)
         jumin = If(jumin, NewJumin())
         Exec("REPLACE INTO wj (wj_chart, wj_suname, wj_hptel, wj_post, wj_juso, wj_sex, wj_birthday, wj_wekuk, wj_jumin, wj_etc22)
-              VALUES (@p0, '홍길동', '01012345678', '04524', '서울특별시 중구 세종대로 110', 'M', '19800101', @p2, AES_ENCRYPT(@p1, @p3), NULL)",
-             chart, jumin, wekuk, EncKey)
+              VALUES (@p0, '홍길동', '01012345678', '04524', '서울특별시 중구 세종대로 110', 'M', '19800101', @p2, AES_ENCRYPT(@p1, @p3), AES_ENCRYPT(@p4, @p3))",
+             chart, jumin, wekuk, EncKey, passport)
     End Sub
 
     ' The agency token pair of business 1 (empty removes it), as the start reads it.

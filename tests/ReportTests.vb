@@ -24,6 +24,10 @@ Public Class ReportTests
         Return File.ReadAllText($"C:\talneTro\bin\InfectLogFile_{Now:yyyyMMdd}.txt")
     End Function
 
+    Private Shared Function LastRequest() As String
+        Return TodaysLog().Split({vbLf}, StringSplitOptions.None).Last(Function(l) l.Contains("Request :"))
+    End Function
+
     <Fact> Public Sub OccurrenceReportIsFiledAndTheRowShowsDone()
         AddPatient("T-OCC")
         Dim auto = AddEntry("T-OCC")
@@ -58,7 +62,11 @@ Public Class ReportTests
         Ui.Finish()
         Dim errors As New List(Of String)
         Dim reopened As Boolean
-        Ui.Script(Click("btnSend"),
+        Dim onset As Date
+        Ui.Script(Sub(f)
+                      DirectCast(f, frmAddReport).dtpBalYmd.Value = Today.AddDays(-2)
+                      Click("btnSend")(f)
+                  End Sub,
                   Sub(f)
                       Dim sh = DirectCast(f, frmErrorMsg).sprList.Sheets(0)
                       errors.AddRange(Enumerable.Range(0, sh.RowCount).Select(Function(i) CStr(sh.Cells(i, 0).Value)))
@@ -66,20 +74,37 @@ Public Class ReportTests
                   End Sub,
                   Sub(f)
                       reopened = TypeOf f Is frmAddReport
+                      onset = DirectCast(f, frmAddReport).dtpBalYmd.Value.Date
                       Click("btnExit")(f)
                   End Sub)
         ClickRow(frm, "T-DUP2", "발생신고")
         Ui.Finish()
         Assert.NotEmpty(errors)
         Assert.True(reopened)
+        Assert.Equal(Today.AddDays(-2), onset)
         Assert.Equal("0", Db.Value("SELECT il_check1 FROM infectlist WHERE il_auto = @p0", auto))
+    End Sub
+
+    <Fact> Public Sub ForeignPatientWithoutANumberTakesTheStoredPassport()
+        AddPatient("T-FRGN", "8001015000000", "1", "M1234567")
+        AddEntry("T-FRGN")
+        Dim frm = RegisterTests.ShowList()
+        Dim passport As String = ""
+        Ui.Script(Sub(f) Ui.Invoke(f, "sprNation_CellDoubleClick", DirectCast(f, frmNationChoice).sprNation, New CellClickEventArgs(0, 0, MouseButtons.Left, False)),
+                  Sub(f)
+                      passport = DirectCast(f, frmAddReport).txtPassPort.Text
+                      Click("btnExit")(f)
+                  End Sub)
+        ClickRow(frm, "T-FRGN", "발생신고")
+        Ui.Finish()
+        Assert.Equal("M1234567", passport)
     End Sub
 
     Private Shared Function OccurrenceForm() As frmAddReport
         Return New frmAddReport With {.Gubun = "0", .OCC = New InfectModel.Occurrence With {
             .ptntNm = "홍길동", .idntUnknwnYn = "N", .ptntTelno = "010-1234-5678", .ptntFrgnrYn = "N", .ptntRrnoYn = "Y",
             .ptntRrno = NewJumin(), .ptntDthCd = "10", .icdCd = "NA0003", .ptntClsfCd = "01", .dgnsYmd = Now.ToString("yyyyMMdd"),
-            .dbtSmptmCd = "01", .dgnsInspExctnCd = "01"}}
+            .onstYmd = Now.ToString("yyyyMMdd"), .dbtSmptmCd = "01", .dgnsInspExctnCd = "01"}}
     End Function
 
     <Fact> Public Sub DeathNeedsCauseAndDate()
@@ -153,10 +178,17 @@ Public Class ReportTests
                       pick(search, search.sprSpc, "sprSpc_CellDoubleClick", "0101")
                       search.btnSend.PerformClick()
                   End Sub,
-                  Again(Click("btnSend")))
+                  Again(Sub(f)
+                            DirectCast(f, frmAddReport).txtPtgDocNm.Text = "Kim & Lee"
+                            Click("btnSend")(f)
+                        End Sub))
+        WSREC.YoungsuPrtProg = ""
         ClickRow(frm, "T-PTG", "병원체신고")
         Ui.Finish()
+        Program.LoadSettings()
         Assert.Equal("1", Db.Value("SELECT il_check2 FROM infectlist WHERE il_auto = @p0", auto))
+        Assert.Contains("&crltnYn=1&", LastRequest())
+        Assert.Contains("&instfrfrPicNm=Kim+%26+Lee&ptntNm=****&", LastRequest())
     End Sub
 
     <Fact> Public Sub PtgSearchAsksForMissingCodesAndOtherNames()
@@ -252,7 +284,7 @@ Public Class ReportTests
 
     Private Shared Function Occurrence(death As String) As InfectModel.Occurrence
         Return New InfectModel.Occurrence With {.ptntNm = "김환자", .ptntTelno = "010-1111-2222", .idntUnknwnYn = "N", .ptntFrgnrYn = "N",
-            .ptntRrnoYn = "Y", .ptntRrno = NewJumin(), .ptntDthCd = death, .csdth1Cn = "폐렴", .dthYmd = Now.ToString("yyyyMMdd"),
+            .ptntRrnoYn = "Y", .ptntRrno = NewJumin(), .ptntDthCd = death, .csdth1Cn = "폐렴 & 패혈증", .dthYmd = Now.ToString("yyyyMMdd"),
             .icdCd = "NA0012", .ptntClsfCd = "01", .dgnsYmd = Now.ToString("yyyyMMdd"), .onstYmd = Now.ToString("yyyyMMdd"),
             .dbtSmptmCd = "01", .dgnsInspExctnCd = "01", .invrYn = "N", .dclrInstId = "12345678", .dclrInstDgnsDrNm = "김의사"}
     End Function
@@ -262,16 +294,18 @@ Public Class ReportTests
         Dim reInput As Boolean
         WSREC.YoungsuPrtProg = "1,1,12345678"
         Assert.True(report.OccurrenceReport("1", Occurrence("10"), reInput))
-        Dim survivor = TodaysLog().Split({vbLf}, StringSplitOptions.None).Last(Function(l) l.Contains("Request :"))
+        Dim survivor = LastRequest()
         WSREC.YoungsuPrtProg = "1"
         Assert.True(report.OccurrenceReport("1", Occurrence("20"), reInput))
         Program.LoadSettings()
-        Dim death = TodaysLog().Split({vbLf}, StringSplitOptions.None).Last(Function(l) l.Contains("Request :"))
+        Dim death = LastRequest()
         Assert.Contains("&crltnYn=0&", survivor)
         Assert.Contains("&crltnYn=1&", death)
         Assert.DoesNotContain("csdth1Cn", survivor)
-        Assert.Contains("&csdth1Cn=폐렴&dthYmd=", death)
+        Assert.Contains("&csdth1Cn=" & modInfectManagement.UrlEncode("폐렴 & 패혈증", Text.Encoding.UTF8) & "&dthYmd=", death)
         Assert.Contains("&certKeyVl=****&certPswdVl=****", death)
+        Assert.Contains("&ptntNm=****&idntUnknwnYn=N&ptntTelno=****&", death)
+        Assert.Contains("&ptntRrno=****&ptntPno=****&", death)
         Assert.DoesNotContain("TEST-TOKEN", death)
     End Sub
 
