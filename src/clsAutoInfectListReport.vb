@@ -385,7 +385,7 @@ Public Class clsAutoInfectListReport
     Public Function PtgReport(Saup As String, ptg As InfectModel.Pathogen, ByRef ReInput As Boolean) As Boolean
 
         ' Same request, logging and response handling as OccurrenceReport, with pathogen fields in
-        ' the body.
+        ' the body; of the patient's fields, the log masks the name.
         Dim YoungsuPrtProg As String
         Dim Num() As String = Split(WSREC.YoungsuPrtProg, ",")
         If Num.Count > 1 Then
