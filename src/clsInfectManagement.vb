@@ -66,14 +66,14 @@ Public Class clsInfectManagement
         End If
 
 
-        Dim kwaSpdLoad As New frmInfectList
+        Dim infectListForm As New frmInfectList
 
-        If kwaSpdLoad.firstSetting = True Then
-            kwaSpdLoad.tUsrR = tUsrR
-            kwaSpdLoad.ShowDialog()
+        If infectListForm.firstSetting = True Then
+            infectListForm.tUsrR = tUsrR
+            infectListForm.ShowDialog()
         End If
-        kwaSpdLoad.Dispose()
-        kwaSpdLoad = Nothing
+        infectListForm.Dispose()
+        infectListForm = Nothing
 
         ' Returns True even when no token is set or the dialog was not shown.
         Return True
@@ -118,9 +118,9 @@ Public Class clsInfectManagement
             Return
         End If
         Dim tokenApply = New frmTokenApply()
-        Dim frmTokenApply2 = Windows.Forms.Application.OpenForms("frmTokenApply")
+        Dim openTokenApply = Windows.Forms.Application.OpenForms("frmTokenApply")
         ' The form built above is shown only when no token form is already open.
-        If frmTokenApply2 Is Nothing Then
+        If openTokenApply Is Nothing Then
             tokenApply.mUsrR = tUsrR
             tokenApply.Show()
             tokenApply = Nothing

@@ -106,7 +106,7 @@ Partial Public Class frmAddReport
                 txtDtlExmCdListNm.Text = f.ExmCode
             End If
             txtExmEtcNm.Text = f.ExmEtc
-            txtPtgCode.Text = f.PtcCode
+            txtPtgCode.Text = f.PtgCode
             ' Only the specimen code decides the colour of all six boxes. A filled exam code with
             ' an empty specimen code is still marked yellow.
             If f.spcCode <> "" Then

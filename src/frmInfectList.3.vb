@@ -46,30 +46,30 @@ Partial Public Class frmInfectList
         ' 02-123-4567. Other prefixes follow the 01 rule.
         ptntRs.ptntTelno = RemoveNonNumericChar(ptntRs.ptntTelno)
         If Mid(ptntRs.ptntTelno, 1, 2) = "01" Then
-            Dim prtYYY As String
+            Dim hyphenTel As String
             If Len(ptntRs.ptntTelno) >= 11 Then
-                prtYYY = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 4) & "-" & Mid(ptntRs.ptntTelno, 8)
+                hyphenTel = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 4) & "-" & Mid(ptntRs.ptntTelno, 8)
             Else
-                prtYYY = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 3) & "-" & Mid(ptntRs.ptntTelno, 7)
+                hyphenTel = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 3) & "-" & Mid(ptntRs.ptntTelno, 7)
             End If
-            ptntRs.ptntTelno = prtYYY
+            ptntRs.ptntTelno = hyphenTel
         Else
             If Mid(ptntRs.ptntTelno, 1, 2) = "02" Then
-                Dim prtYYY As String
+                Dim hyphenTel As String
                 If Len(ptntRs.ptntTelno) >= 10 Then
-                    prtYYY = Strings.Left(ptntRs.ptntTelno, 2) & "-" & Mid(ptntRs.ptntTelno, 3, 4) & "-" & Mid(ptntRs.ptntTelno, 7)
+                    hyphenTel = Strings.Left(ptntRs.ptntTelno, 2) & "-" & Mid(ptntRs.ptntTelno, 3, 4) & "-" & Mid(ptntRs.ptntTelno, 7)
                 Else
-                    prtYYY = Strings.Left(ptntRs.ptntTelno, 2) & "-" & Mid(ptntRs.ptntTelno, 3, 3) & "-" & Mid(ptntRs.ptntTelno, 6)
+                    hyphenTel = Strings.Left(ptntRs.ptntTelno, 2) & "-" & Mid(ptntRs.ptntTelno, 3, 3) & "-" & Mid(ptntRs.ptntTelno, 6)
                 End If
-                ptntRs.ptntTelno = prtYYY
+                ptntRs.ptntTelno = hyphenTel
             Else
-                Dim prtYYY As String
+                Dim hyphenTel As String
                 If Len(ptntRs.ptntTelno) >= 11 Then
-                    prtYYY = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 4) & "-" & Mid(ptntRs.ptntTelno, 8)
+                    hyphenTel = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 4) & "-" & Mid(ptntRs.ptntTelno, 8)
                 Else
-                    prtYYY = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 3) & "-" & Mid(ptntRs.ptntTelno, 7)
+                    hyphenTel = Strings.Left(ptntRs.ptntTelno, 3) & "-" & Mid(ptntRs.ptntTelno, 4, 3) & "-" & Mid(ptntRs.ptntTelno, 7)
                 End If
-                ptntRs.ptntTelno = prtYYY
+                ptntRs.ptntTelno = hyphenTel
             End If
         End If
         ptntRs.ptntRrno = m.jumin
@@ -236,25 +236,25 @@ Partial Public Class frmInfectList
         ' The dialog reopens until the report succeeds. Cancel leaves with the entry still
         ' unreported.
         Do
-            Dim frm2 As New frmAddReport()
-            frm2.OCC = ptntRs
-            frm2.OccAuto = oilR.Auto
-            frm2.Gubun = "0"
-            frm2.ShowDialog()
-            frm2.Dispose()
-            If frm2.Cancel = True Then Exit Sub
+            Dim reportForm As New frmAddReport()
+            reportForm.OCC = ptntRs
+            reportForm.OccAuto = oilR.Auto
+            reportForm.Gubun = "0"
+            reportForm.ShowDialog()
+            reportForm.Dispose()
+            If reportForm.Cancel = True Then Exit Sub
             ' The edited record replaces ptntRs, so a retry starts from the user's last input, not
             ' the defaults.
-            ptntRs = frm2.OCC
-            frm2 = Nothing
+            ptntRs = reportForm.OCC
+            reportForm = Nothing
 
-            Dim bottomSpreadUpdate As Boolean = False
-            Dim result = _clsAutoInfectListReport.OccurrenceReport(oilR.Saup, ptntRs, bottomSpreadUpdate)
+            Dim reInput As Boolean = False
+            Dim result = _clsAutoInfectListReport.OccurrenceReport(oilR.Saup, ptntRs, reInput)
 
             If result = False Then
-                ' When the report fails but bottomSpreadUpdate is True, the loop repeats without a
+                ' When the report fails but reInput is True, the loop repeats without a
                 ' message. Any other failure ends with no flag set.
-                If bottomSpreadUpdate Then
+                If reInput Then
                 Else
                     modCommon.Msg("발생신고를 실패하였습니다.")
                     Exit Sub
@@ -319,21 +319,21 @@ Partial Public Class frmInfectList
         ptgRs.inisPicNm = oilR.docName
 
         Do
-            Dim frm2 As New frmAddReport()
-            frm2.PTG = ptgRs
-            frm2.Gubun = "1"
-            frm2.ShowDialog()
-            frm2.Dispose()
-            If frm2.Cancel = True Then Exit Sub
-            ptgRs = frm2.PTG
-            frm2 = Nothing
+            Dim reportForm As New frmAddReport()
+            reportForm.PTG = ptgRs
+            reportForm.Gubun = "1"
+            reportForm.ShowDialog()
+            reportForm.Dispose()
+            If reportForm.Cancel = True Then Exit Sub
+            ptgRs = reportForm.PTG
+            reportForm = Nothing
 
-            Dim bottomUpdate As Boolean = False
-            Dim result = _clsAutoInfectListReport.PtgReport(oilR.Saup, ptgRs, bottomUpdate)
+            Dim reInput As Boolean = False
+            Dim result = _clsAutoInfectListReport.PtgReport(oilR.Saup, ptgRs, reInput)
 
-            ' Same retry rule as the occurrence report, keyed on bottomUpdate.
+            ' Same retry rule as the occurrence report, keyed on reInput.
             If result = False Then
-                If bottomUpdate Then
+                If reInput Then
                 Else
                     modCommon.Msg("병원체신고를 실패하였습니다.")
                     Exit Sub

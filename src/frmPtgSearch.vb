@@ -3,23 +3,23 @@ Imports cspModCommon.modCommon
 Imports cspModComSpread.modComSpread
 
 Public Class frmPtgSearch
-    Private ReadOnly Property sv1 As FarPoint.Win.Spread.SheetView
+    Private ReadOnly Property ptgSheet As FarPoint.Win.Spread.SheetView
         Get
             Return sprPtg.ActiveSheet()
         End Get
     End Property
-    Private ReadOnly Property sv2 As FarPoint.Win.Spread.SheetView
+    Private ReadOnly Property exmSheet As FarPoint.Win.Spread.SheetView
         Get
             Return sprExm.ActiveSheet()
         End Get
     End Property
-    Private ReadOnly Property sv3 As FarPoint.Win.Spread.SheetView
+    Private ReadOnly Property spcSheet As FarPoint.Win.Spread.SheetView
         Get
             Return sprSpc.ActiveSheet()
         End Get
     End Property
     Friend pCode As String
-    Friend PtcCode As String
+    Friend PtgCode As String
     Friend ExmCode As String
     Friend ExmEtc As String
     Friend spcCode As String
@@ -69,29 +69,29 @@ Public Class frmPtgSearch
 
         If dt.Rows.Count = 0 Then
             ' An empty pathogen search clears the old list, so nothing stale can be picked.
-            If Gubun = "01" Then sv1.RowCount = 0
+            If Gubun = "01" Then ptgSheet.RowCount = 0
             Exit Sub
         End If
 
         Select Case Gubun
             Case "01"
 
-                With sv1
+                With ptgSheet
                     ' Setting the count to zero first drops the old rows before the sheet is sized
                     ' for the new result.
                     .RowCount = 0
                     .RowCount = dt.Rows.Count
 
                     For Each dr As DataRow In dt.Rows
-                        CellX(sv1, row, "구분").Value = dr("ib_subjectname")
-                        CellX(sv1, row, "코드").Value = dr("ib_code")
-                        CellX(sv1, row, "한글명").Value = dr("ib_korname")
-                        CellX(sv1, row, "영문명").Value = dr("ib_engname")
+                        CellX(ptgSheet, row, "구분").Value = dr("ib_subjectname")
+                        CellX(ptgSheet, row, "코드").Value = dr("ib_code")
+                        CellX(ptgSheet, row, "한글명").Value = dr("ib_korname")
+                        CellX(ptgSheet, row, "영문명").Value = dr("ib_engname")
                         row += 1
                     Next
                 End With
             Case "02"
-                With sv2
+                With exmSheet
                     .RowCount = 0
                     .RowCount = dt.Rows.Count
 
@@ -107,42 +107,42 @@ Public Class frmPtgSearch
                             ' 검출검사. A prefix not listed here leaves 구분 blank.
                             Select Case Strings.Left(dr("ib_code"), 2)
                                 Case "01"
-                                    CellX(sv2, row, "구분").Value = "배양검사"
+                                    CellX(exmSheet, row, "구분").Value = "배양검사"
                                 Case "02"
-                                    CellX(sv2, row, "구분").Value = "유전자 검출검사"
+                                    CellX(exmSheet, row, "구분").Value = "유전자 검출검사"
                                 Case "03"
-                                    CellX(sv2, row, "구분").Value = "항체 검출검사"
+                                    CellX(exmSheet, row, "구분").Value = "항체 검출검사"
                                 Case "04"
-                                    CellX(sv2, row, "구분").Value = "항원 검출검사"
+                                    CellX(exmSheet, row, "구분").Value = "항원 검출검사"
                                 Case "05"
-                                    CellX(sv2, row, "구분").Value = "현미경검사"
+                                    CellX(exmSheet, row, "구분").Value = "현미경검사"
                                 Case "06"
-                                    CellX(sv2, row, "구분").Value = "항생제 감수성 검사"
+                                    CellX(exmSheet, row, "구분").Value = "항생제 감수성 검사"
                                 Case "07"
-                                    CellX(sv2, row, "구분").Value = "독소 검출 검사"
+                                    CellX(exmSheet, row, "구분").Value = "독소 검출 검사"
                                 Case "08"
-                                    CellX(sv2, row, "구분").Value = "HIV 검출검사"
+                                    CellX(exmSheet, row, "구분").Value = "HIV 검출검사"
                                 Case "09"
-                                    CellX(sv2, row, "구분").Value = "기타(서술형)"
+                                    CellX(exmSheet, row, "구분").Value = "기타(서술형)"
                             End Select
-                            CellX(sv2, row, "코드").Value = dr("ib_code")
-                            CellX(sv2, row, "검사명").Value = dr("ib_korname")
+                            CellX(exmSheet, row, "코드").Value = dr("ib_code")
+                            CellX(exmSheet, row, "검사명").Value = dr("ib_korname")
                             row += 1
                         End If
 
                     Next
                 End With
             Case "03"
-                With sv3
+                With spcSheet
                     .RowCount = 0
                     .RowCount = dt.Rows.Count
 
                     For Each dr As DataRow In dt.Rows
-                        CellX(sv3, row, "구분").Value = dr("ib_subject")
-                        CellX(sv3, row, "구분명").Value = dr("ib_subjectname")
-                        CellX(sv3, row, "코드").Value = dr("ib_code")
-                        CellX(sv3, row, "한글명").Value = dr("ib_korname")
-                        CellX(sv3, row, "영문명").Value = dr("ib_engname")
+                        CellX(spcSheet, row, "구분").Value = dr("ib_subject")
+                        CellX(spcSheet, row, "구분명").Value = dr("ib_subjectname")
+                        CellX(spcSheet, row, "코드").Value = dr("ib_code")
+                        CellX(spcSheet, row, "한글명").Value = dr("ib_korname")
+                        CellX(spcSheet, row, "영문명").Value = dr("ib_engname")
                         row += 1
                     Next
                 End With
@@ -150,7 +150,7 @@ Public Class frmPtgSearch
 
 
     End Sub
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Init()
     End Sub
     Private Sub Init()
@@ -204,18 +204,18 @@ Public Class frmPtgSearch
     End Sub
 
     Private Sub sprPtg_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprPtg.CellDoubleClick
-        With sv1
-            txtPtgCode.Text = CellX(sv1, e.Row, "코드").Value
-            txtPtgName.Text = CellX(sv1, e.Row, "한글명").Value
+        With ptgSheet
+            txtPtgCode.Text = CellX(ptgSheet, e.Row, "코드").Value
+            txtPtgName.Text = CellX(ptgSheet, e.Row, "한글명").Value
         End With
     End Sub
 
     Private Sub sprExm_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprExm.CellDoubleClick
-        With sv2
-            txtExmCode.Text = CellX(sv2, e.Row, "코드").Value
-            txtExmName.Text = CellX(sv2, e.Row, "검사명").Value
+        With exmSheet
+            txtExmCode.Text = CellX(exmSheet, e.Row, "코드").Value
+            txtExmName.Text = CellX(exmSheet, e.Row, "검사명").Value
             ' Any method code starting with "09" opens the free-text box.
-            If Strings.Left(CellX(sv2, e.Row, "코드").Value, 2) = "09" Then
+            If Strings.Left(CellX(exmSheet, e.Row, "코드").Value, 2) = "09" Then
                 txtExmEtc.Enabled = True
                 txtExmEtc.Select()
             Else
@@ -226,12 +226,12 @@ Public Class frmPtgSearch
     End Sub
 
     Private Sub sprSpc_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprSpc.CellDoubleClick
-        With sv3
+        With spcSheet
 
-            txtSpcCode.Text = CellX(sv3, e.Row, "코드").Value
-            txtSpcName.Text = CellX(sv3, e.Row, "한글명").Value
+            txtSpcCode.Text = CellX(spcSheet, e.Row, "코드").Value
+            txtSpcName.Text = CellX(spcSheet, e.Row, "한글명").Value
             ' Only the exact specimen code "9901" opens the free-text box.
-            If CellX(sv3, e.Row, "코드").Value = "9901" Then
+            If CellX(spcSheet, e.Row, "코드").Value = "9901" Then
                 txtSpcEtc.Enabled = True
                 txtSpcEtc.Select()
             Else
@@ -309,7 +309,7 @@ Public Class frmPtgSearch
 
         ' The caller reads these after the form is closed. They are plain string fields, so they
         ' keep their values. They are set only here, after every check has passed.
-        PtcCode = txtPtgCode.Text
+        PtgCode = txtPtgCode.Text
         ExmCode = txtExmCode.Text
         ExmEtc = txtExmEtc.Text
         spcCode = txtSpcCode.Text
