@@ -5,17 +5,8 @@
 Public Class InfectModel
     '감염병 원인체 신고 하기 위한 유니폼 구조체
     Public Structure Pathogen
-        ''' <summary>
-        ''' Dim fields in a Structure are Public. Every field is a String and stays Nothing until
-        ''' assigned. A Pathogen is a value type and is copied on assignment, so editing a copy
-        ''' taken from a collection leaves the stored item unchanged.
-        ''' </summary>
         Dim certKeyVl       As String
         Dim certPswdVl      As String
-        ''' <summary>
-        ''' Nothing here rejects values other than Y, y, N or n, and the letter's case is kept as
-        ''' given.
-        ''' </summary>
         Dim crltnYn         As String   '정정여부  ‘Y’,’y’,’N’,’n’중에 하나만 가능
         Dim rspnsMsgTypeCd  As String
         Dim hsptlDevBizPicNm As String
@@ -44,10 +35,6 @@ Public Class InfectModel
 
     '감염병 발생 신고 하기 위한 유니폼 구조체
     Public Structure Occurrence
-        ''' <summary>
-        ''' Occurrence is also a value type, so assigning it copies it and unassigned fields stay
-        ''' Nothing.
-        ''' </summary>
         Dim certKeyVl As String
         Dim certPswdVl As String
         Dim crltnYn As String   '정정여부  ‘Y’,’y’,’N’,’n’중에 하나만 가능
@@ -65,9 +52,6 @@ Public Class InfectModel
         Dim ptntRrno As String   '환자 주민번호'
         Dim ptntPno As String   '환자 여권'
         Dim ptntGndrCd As String   '환자 성별코드'
-        ''' <summary>
-        ''' The age is a String with no numeric check.
-        ''' </summary>
         Dim ptntAgeVl As String   '환자 나이'
         Dim ptntCrCd As String   '환자 국내체류 관계코드 [01:긴급피난, 02:내국인, 03:내국동포, 11:아포스티유, 12:유학생, 13:새터민, 14:다문화결혼이민, 15:향후사용, 16:관광통과, 21:영주권자, 22:통상, 23:국제기구직원, 24:QR, 25:취업, 26:방문취업, 27:일시방문비취업, 28:사업투자경영, 29:선원,항해자, 30:계절근로, 31:방문동거, 32:재외동포, 40:교육, 41:연구, 42:유학, 43:기업투자, 44:전문인력, 45:주재원, 46:선교, 47:미군, 50:방문, 51:단수비자, UU:미확인/불명확]'
         Dim ptntRnZip As String   '환자 도로명 우편번호'
@@ -92,9 +76,6 @@ Public Class InfectModel
         Dim csdth2Cn As String      '원인(코드)
         Dim csdth3Cn As String      '원인(코드)
         Dim csdth4Cn As String      '원인(코드)
-        ''' <summary>
-        ''' The periods are Strings, so this type does not enforce the 1 to 365 range.
-        ''' </summary>
         Dim srvlPerd1Cn As String      '치료 기간(1~365로 입력)
         Dim srvlPerd2Cn As String      '치료 기간(1~365로 입력)
         Dim srvlPerd3Cn As String      '치료 기간(1~365로 입력)

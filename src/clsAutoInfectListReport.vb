@@ -69,7 +69,6 @@ Public Class clsAutoInfectListReport
         ' Only 200 and 201 count as a reply. Any other status logs statusText and returns False.
         If response.status = 200 Or response.status = 201 Then
             Dim ResponseText As String = response.responseText
-            Dim ResponseType As String = response.getResponseHeader("Content-Type")
             '응답 데이터 로그 기록
             Using writer As New StreamWriter(logFilePath, True)
                 writer.WriteLine(String.Format("[{0}] - Response : {1}", DateTime.Now, ResponseText))
@@ -142,7 +141,6 @@ Public Class clsAutoInfectListReport
 
         If responseN.status = 200 Or responseN.status = 201 Then
             ResponseText = responseN.responseText
-            Dim ResponseType = responseN.getResponseHeader("Content-Type")
 
             '응답 데이터 로그 기록
             Using writer As New StreamWriter(logFilePath, True)
@@ -158,11 +156,7 @@ Public Class clsAutoInfectListReport
             For Each jObj As JObject In jsonArray
                 Dim ntcMttrSn As JToken = jObj.SelectToken("ntcMttrSn")
                 Dim ntcMttrTtlNm As JToken = jObj.SelectToken("ntcMttrTtlNm")
-                Dim ntcMttrCn As JToken = jObj.SelectToken("ntcMttrCn")
                 Dim ntcMttrCnS As String = jObj.SelectToken("ntcMttrCn")
-                ' In a VB string "\r\n" is four literal characters, not a line break, so this
-                ' turns escaped break markers in the notice text into real line breaks before the
-                ' text is stored. A notice without content stays Nothing.
                 ntcMttrCnS = ntcMttrCnS?.Replace("\r\n", Environment.NewLine)
                 Dim ntcMttrTypeCd As JToken = jObj.SelectToken("ntcMttrTypeCd")
                 Dim regDt As JToken = jObj.SelectToken("regDt")
@@ -226,8 +220,6 @@ Public Class clsAutoInfectListReport
         ' Returns True only when the server reports success. On a rejected report, ReInput carries
         ' the dialog's choice back to the caller.
         Dim ApplyURL As String
-        ' Fixed-width yyyyMMdd strings sort in the same order as the days they stand for, so this
-        ' string comparison picks the endpoint by calendar day without parsing a date.
         If DateTime.Now.ToString("yyyyMMdd") < "20231202" Then
             ApplyURL = "https://tids.goability.co.kr:5444/api/isa/autoInftnsds/autoInftnsdsRegist"
         Else
@@ -329,7 +321,6 @@ Public Class clsAutoInfectListReport
 
         If response.status = 200 Or response.status = 201 Then
             Dim ResponseText As String = response.responseText
-            Dim ResponseType As String = response.getResponseHeader("Content-Type")
 
             '응답 데이터 로그 기록
             Using writer As New StreamWriter(logFilePath, True)
@@ -457,7 +448,6 @@ Public Class clsAutoInfectListReport
 
         If response.status = 200 Or response.status = 201 Then
             Dim ResponseText As String = response.responseText
-            Dim ResponseType As String = response.getResponseHeader("Content-Type")
 
             '응답 데이터 로그 기록
             Using writer As New StreamWriter(logFilePath, True)

@@ -45,7 +45,6 @@ Public Class clsInfectManagement
         Dim strdate As String = dt.ToString("yyyyMMdd")
         Dim flag = False
 
-        ' yyyyMMdd is fixed width, so string comparison orders dates correctly.
         If strdate < "20231230" Then
             If Trim(Mid(WSREC.YoungsuPrtProg, 5)) = "" Then
                 Msg("환경설정(서버 207)의 감염병 자동신고 설정의 인증서정보를 확인하세요.!!", MessageBoxButtons.OK, 1, "")
@@ -85,9 +84,9 @@ Public Class clsInfectManagement
             Dim errorList = InfectListRepository.GetErrors()
             For Each errorEach In errorList
                 If JsExists(errorEach.Saup, errorEach.Chart, errorEach.Weibgu, errorEach.Ymd, errorEach.infectGubun, errorEach.infectCode) Then
-                    InfectListRepository.UpdateErrorChecked(CLng(errorEach.Auto))
+                    InfectListRepository.UpdateErrorChecked(errorEach.Auto)
                 Else
-                    InfectListRepository.UpdateErrorToDc(CLng(errorEach.Auto))
+                    InfectListRepository.UpdateErrorToDc(errorEach.Auto)
                 End If
             Next
         End If
@@ -96,7 +95,7 @@ Public Class clsInfectManagement
         If infectCode = "" Then Return
 
         ' Any open detail form is closed and disposed first, so at most one stays open.
-        Dim frmInfect As frmInfectManagement = CType(Windows.Forms.Application.OpenForms("frmInfectManagement"), frmInfectManagement)
+        Dim frmInfect As frmInfectManagement = Windows.Forms.Application.OpenForms("frmInfectManagement")
 
         If frmInfect Is Nothing = False Then
             frmInfect.Close()

@@ -234,9 +234,7 @@ Partial Public Class frmAddReport
             End Select
 
             ' ParseExact throws if dgnsYmd or onstYmd is not an exact yyyyMMdd date.
-            Dim dthYmd As DateTime = DateTime.ParseExact(Occ.dgnsYmd, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
-
-            dtpJinYmd.Value = dthYmd
+            dtpJinYmd.Value = DateTime.ParseExact(Occ.dgnsYmd, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
 
             If Occ.dbtSmptmCd = "01" Then
 
@@ -292,8 +290,7 @@ Partial Public Class frmAddReport
 
             Else
 
-                Dim dthYmd As DateTime = DateTime.ParseExact(Ptg.ptntBrthYmd, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
-                dtpPtgBirth.Value = dthYmd
+                dtpPtgBirth.Value = DateTime.ParseExact(Ptg.ptntBrthYmd, "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
                 dtpPtgBirth.BackColor = Color.White
 
             End If
@@ -309,8 +306,6 @@ Partial Public Class frmAddReport
             End If
 
             txtPtgChart.Text = Ptg.ptntRgstno
-
-            Dim ToDay As String = DateTime.Now.ToString("yyyyMMdd")
 
             Call CombJinSet(cmbPtgJin)
 

@@ -71,7 +71,7 @@ Partial Public Class frmInfectList
         GetJrGubun = ""
         ' Val turns a blank or non-numeric Saup into 0, so such rows exit here. The 1 to 4 check
         ' guards the WKSREC index on the next line.
-        Dim num As Integer = CInt(Val(ilR.Saup))
+        Dim num As Integer = Val(ilR.Saup)
         If num < 1 OrElse num > 4 Then
             Exit Function
         End If
@@ -219,25 +219,19 @@ AND jr_dc <> '1' "
 
         ' The codes 11, 12 and 13 match the ones sprList_ButtonClicked uses for columns 10, 11 and
         ' 12.
-        Dim infectType As String = "11"
-
-        Call infectListShow(infectType)
+        Call infectListShow("11")
 
     End Sub
 
     Private Sub cmdSRList_Click(sender As Object, e As EventArgs) Handles cmdSRList.Click
 
-        Dim infectType As String = "12"
-
-        Call infectListShow(infectType)
+        Call infectListShow("12")
 
     End Sub
 
     Private Sub cmdIRList_Click(sender As Object, e As EventArgs) Handles cmdIRList.Click
 
-        Dim infectType As String = "13"
-
-        Call infectListShow(infectType)
+        Call infectListShow("13")
 
     End Sub
 
@@ -425,9 +419,6 @@ AND jr_dc <> '1' "
 
     End Sub
 
-    ''' <summary>
-    ''' A Boolean optional of Nothing is False, so cmdSend opens the single-record view.
-    ''' </summary>
     Private Sub infectSpecimentShow(infectType As String, Optional infectListShow As Boolean = Nothing)
 
         '중복으로 열려 있을 때 처리
@@ -457,7 +448,6 @@ AND jr_dc <> '1' "
         Dim ispR As New infectionSpecimenRecord
 
         ispRecordClear(ispR)
-        ' Mid is 1-based, so the first four characters are skipped, e.g. "ABCD1234" gives "1234".
         ispR.OGCR = Trim(Mid(WSREC.YoungsuPrtProg, 5))
         ispR.DPLCT_AT = "1"
         ispR.RSPNS_MSSAGE_TY = "0"
@@ -505,11 +495,9 @@ AND jr_dc <> '1' "
 
         With sprList.ActiveSheet
 
-            Dim ActiveColumnIndex As Integer = .ActiveColumnIndex
-
             ' The column numbers must match the ones infectList assigns. Clicking a button makes
             ' its cell active, so ActiveColumnIndex is the clicked column.
-            Select Case ActiveColumnIndex
+            Select Case .ActiveColumnIndex
 
                 Case 6
 

@@ -38,8 +38,7 @@ Partial Public Class frmInfectList
         ' A blank phone is asked for once. If it is still blank, the report goes on with an empty
         ' number.
         If ptntRs.ptntTelno = "" Then
-            Dim ptntTel = InputBox("환자 전화번호를 입력하세요" & vbCrLf & vbCrLf & "(필수 입력값입니다)", "전화번호 입력")
-            ptntRs.ptntTelno = ptntTel
+            ptntRs.ptntTelno = InputBox("환자 전화번호를 입력하세요" & vbCrLf & vbCrLf & "(필수 입력값입니다)", "전화번호 입력")
         End If
         ' Digits only, then hyphenated. For example, 01012345678 becomes 010-1234-5678, 0101234567
         ' becomes 010-123-4567, 0212345678 becomes 02-1234-5678, and 021234567 becomes
@@ -98,8 +97,7 @@ Partial Public Class frmInfectList
                     ptntRs.idntUnknwnYn = "N"
                 End If
                 If m.etc22 = "" And ptntRs.idntUnknwnYn = "Y" Then
-                    Dim ppNum = InputBox("여권번호를 입력하세요" & vbCrLf & vbCrLf & "(외국인 환자인 경우 등록번호가 없으면" & vbCrLf & "여권번호 입력이 필수 입니다)", "여권번호 입력")
-                    ptntRs.ptntPno = ppNum
+                    ptntRs.ptntPno = InputBox("여권번호를 입력하세요" & vbCrLf & vbCrLf & "(외국인 환자인 경우 등록번호가 없으면" & vbCrLf & "여권번호 입력이 필수 입니다)", "여권번호 입력")
                     ' An empty passport, including a cancelled InputBox, stops the whole report
                     ' through unfinished = True and Nothing.
                     If ptntRs.ptntPno = "" Then
@@ -119,8 +117,7 @@ Partial Public Class frmInfectList
                 If m.etc22 <> "" Then
                     ptntRs.ptntPno = m.etc22
                 Else
-                    Dim ppNum = InputBox("여권번호를 입력하세요" & vbCrLf & vbCrLf & "(외국인 환자인 경우 등록번호가 없으면" & vbCrLf & "여권번호 입력이 필수 입니다)", "여권번호 입력")
-                    ptntRs.ptntPno = ppNum
+                    ptntRs.ptntPno = InputBox("여권번호를 입력하세요" & vbCrLf & vbCrLf & "(외국인 환자인 경우 등록번호가 없으면" & vbCrLf & "여권번호 입력이 필수 입니다)", "여권번호 입력")
                     If ptntRs.ptntPno = "" Then
                         modCommon.Msg("외국인 환자인 경우 등록번호가 없으면 여권번호 입력이 필수 입니다!!")
                         '생성여부
@@ -200,7 +197,6 @@ Partial Public Class frmInfectList
 
     Private Sub infectOccReport(oilR As modInfectManagement.infectListRecord)
         Dim unfinished As Boolean '생성여부
-        Dim db As New InfectModel
         Dim ptntRs As New InfectModel.Occurrence
         ' unfinished is set by ptntInjukData. When it is True, ptntRs is Nothing and nothing has
         ' been sent.
@@ -275,7 +271,6 @@ Partial Public Class frmInfectList
     End Sub
 
     Private Sub infectPtgReport(oilR As modInfectManagement.infectListRecord)
-        Dim db As New InfectModel
         Dim ptgRs As New InfectModel.Pathogen
         '기관코드
         ptgRs.certKeyVl = cspModCommon.modCommon.WKSREC(oilR.Saup).kSetup31

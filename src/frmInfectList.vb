@@ -22,24 +22,12 @@ Partial Public Class frmInfectList
 
     Public tUsrR As cspVarSetup.clsVarSetup.userRecord
 
-    ''' <summary>
-    ''' This form instance is created with each list form, before the constructor body runs, even if
-    ''' it is never shown.
-    ''' </summary>
     Private frmInfectManagement As New frmInfectManagement
 
     Private oilR As infectListRecord
 
-    ''' <summary>
-    ''' Being WithEvents, its Handles-clause handlers follow whatever instance this field holds; a
-    ''' new instance starts unwired until assigned here.
-    ''' </summary>
     Private WithEvents _clsAutoInfectListReport As New clsAutoInfectListReport
 
-    ''' <summary>
-    ''' InitializeComponent must run before any control field is used, because every WithEvents
-    ''' control stays Nothing until it runs.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -48,14 +36,10 @@ Partial Public Class frmInfectList
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' On the finalizer path disposing is False, so the container is left alone there.
-            ' Components is Nothing when the designer created none that need it.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' Finally makes the base form release its handle and controls even when disposing the
-            ' components container throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -46,9 +46,6 @@ Module modInfectManagement
         Dim Etc4 As String          ' 기타4
         Dim Etc5 As String          ' 기타5
     End Structure
-    ''' <summary>
-    ''' Declared at module level, so one instance is shared by every caller in the process.
-    ''' </summary>
     Public pilR As infectListRecord
 
     ''' <summary>
@@ -382,8 +379,6 @@ Module modInfectManagement
         ' il_auto is assigned without the & "" guard, so a DBNull or non-numeric value there
         ' throws an InvalidCastException instead of yielding 0.
         RtnValue.Auto = dr("il_auto")
-        ' Appending "" turns a DBNull column into an empty string before Trim. Null text columns
-        ' therefore become "", and surrounding spaces are removed from the rest.
         RtnValue.Saup = Trim(dr("il_saup") & "")         ' 사업자번호
         RtnValue.Weibgu = Trim(dr("il_weibgu") & "")        ' 의료재활기관명
         RtnValue.Chart = Trim(dr("il_chart") & "")         ' 환자 등록 번호
@@ -1038,10 +1033,10 @@ Module modInfectManagement
                 buffer.SetValue(value, pos)
                 pos += 1
             ElseIf (c = " "c) Then
-                buffer(pos) = CByte(43)
+                buffer(pos) = 43
                 pos += 1
             Else
-                buffer(pos) = CByte(37)
+                buffer(pos) = 37
                 pos += 1
                 ' The high nibble comes first, then the low nibble. For example, byte 0xEA gives
                 ' "%ea". Hex digits come out in lower case.
