@@ -9,13 +9,13 @@ Public Class clsInfectManagement
     Private Function JsExists(saup As String, chart As String, weibgu As String, ymd As String, infectGubun As String, infectCode As String) As Boolean
         If weibgu = "2" Then Return True
         Try
-            Dim jsCon As String
+            Dim jsDB As String
 
-            jsCon = If(WKSREC(Val(saup)).kSetup11 = "Y", WSREC.MisDir, WSREC.JinryoDir) & saup
+            jsDB = If(WKSREC(Val(saup)).kSetup11 = "Y", WSREC.MisDir, WSREC.JinryoDir) & saup
 
-            Dim mDB As String
+            Dim jsTable As String
             ' One table per month, e.g. ymd "yyyyMMdd" reads table "js" + "yyyyMM".
-            mDB = String.Format("js{0}", Microsoft.VisualBasic.Left(ymd, 6))
+            jsTable = String.Format("js{0}", Microsoft.VisualBasic.Left(ymd, 6))
             Dim ssQuery As String
             ' The table name cannot go through EscapeString; only the compared values are escaped.
             ssQuery = String.Format(vbCrLf + "SELECT 1 FROM {0}" + vbCrLf +
@@ -24,13 +24,13 @@ Public Class clsInfectManagement
                    "AND js_chart = '{2}'" + vbCrLf +
                    "AND js_ymd = '{3}'" + vbCrLf +
                    "AND js_etc8 = '{4}'" + vbCrLf +
-                   "AND js_etc9 = '{5}'", mDB,
+                   "AND js_etc9 = '{5}'", jsTable,
                    MySql.Data.MySqlClient.MySqlHelper.EscapeString(saup),
                    MySql.Data.MySqlClient.MySqlHelper.EscapeString(chart),
                    MySql.Data.MySqlClient.MySqlHelper.EscapeString(ymd),
                    MySql.Data.MySqlClient.MySqlHelper.EscapeString(infectGubun),
                    MySql.Data.MySqlClient.MySqlHelper.EscapeString(infectCode))
-            Using jsRd As MySql.Data.MySqlClient.MySqlDataReader = MyReader(myCon, ssQuery, jsCon)
+            Using jsRd As MySql.Data.MySqlClient.MySqlDataReader = MyReader(myCon, ssQuery, jsDB)
                 JsExists = jsRd.Read()
             End Using
 
