@@ -1,9 +1,8 @@
 ' Stand-in for the Windows WinHttp request object (COM ProgId "WinHttp.WinHttpRequest.5.1"), which
 ' clsAutoInfectListReport creates with CreateObject and uses late-bound. Only the members the code
-' calls: Open, SetRequestHeader, Send, Status, StatusText, ResponseText, ResponseBody and
-' GetResponseHeader. It does real HTTP, the body sent as UTF-8. When the environment variable
-' WINHTTP_BASE_URL is set (e.g. http://127.0.0.1:8089), every request goes to that origin instead,
-' path and query kept.
+' calls: Open, SetRequestHeader, Send, Status, StatusText, ResponseText and ResponseBody. It does
+' real HTTP, the body sent as UTF-8. When the environment variable WINHTTP_BASE_URL is set (e.g.
+' http://127.0.0.1:8089), every request goes to that origin instead, path and query kept.
 Imports System.IO
 Imports System.Net
 Imports System.Runtime.InteropServices
@@ -100,7 +99,7 @@ Namespace WinHttp
             End Get
         End Property
 
-        Public Function GetResponseHeader(Header As String) As String
+        Private Function GetResponseHeader(Header As String) As String
             If _responseHeaders Is Nothing Then Return ""
             Return If(_responseHeaders(Header), "")
         End Function
